@@ -1,0 +1,6 @@
+Public Class fAbout
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class
