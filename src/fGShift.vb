@@ -25,7 +25,7 @@ Public Class fGShift
 
         minx = fMain.getAIValueForCalibration_JALTALORBabel("GEARX")
         miny = fMain.getAIValueForCalibration_JALTALORBabel("GEARY")
-        maxy = minx
+        maxx = minx
         maxy = miny
         Timer1.Enabled = True
         Timer2.Enabled = True

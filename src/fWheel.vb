@@ -208,7 +208,7 @@ Public Class fWheel
 
     Private Sub fWheel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Seeding min and max with the same reading makes the range 0 until the wheel moves.
-        minWheel = fMain.getAIValueForCalibration_JALTALORBabel("Wheel")
+        minWheel = fMain.getAIValueForCalibration_JALTALORBabel("WHEEL")
         maxWheel = minWheel
         ' These values match the unchecked states of the speed and vibration boxes, so the form
         ' opens with force feedback idle, unlocked and engine off.
