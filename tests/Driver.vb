@@ -28,6 +28,7 @@ Public Module Driver
                                  End Try
                              End Sub)
         ui.SetApartmentState(ApartmentState.STA)
+        ui.CurrentCulture = Globalization.CultureInfo.InvariantCulture
         ui.Start()
         If Not ui.Join(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The forms did not return; a message box may be waiting.")
         Directory.Delete(folder, True)
