@@ -7,10 +7,8 @@ Imports System.Threading
 
 Public Module Driver
 
-    Private folder As String
-
     Public Sub Run(test As Action, ParamArray inputs As String())
-        folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
         Environment.SetEnvironmentVariable("SMKBABEL_INPUTS", Path.Combine(folder, "inputs.txt"))
         Environment.SetEnvironmentVariable("SMKBABEL_OUTPUTS", Path.Combine(folder, "outputs.txt"))
