@@ -178,7 +178,7 @@ Public Class fGShift
             marcha.BackColor = Color.Green
             'CALIBRAMOS MARCHA:
             If (lminx <> Single.Parse(xmin.Text)) Or (lmaxx <> Single.Parse(xmax.Text)) Then
-                fMain.setCalibration_JALTALORBabel("GEARX", Single.Parse(xmax.Text), Single.Parse(xmin.Text))
+                fMain.setCalibration_JALTALORBabel("GEARX", Single.Parse(xmin.Text), Single.Parse(xmax.Text))
             End If
             If (lminy <> Single.Parse(ymin.Text)) Or (lmaxy <> Single.Parse(ymax.Text)) Then
                 fMain.setCalibration_JALTALORBabel("GEARY", Single.Parse(ymin.Text), Single.Parse(ymax.Text))

@@ -62,7 +62,7 @@ Public Class fGShiftTests
                        Assert.Empty(Driver.Sent())
                        Driver.SetInputs("GEARX 0.84", "GEARY -0.84")
                        Driver.Pump(1100)
-                       Dim calibration = {"setCalibration_JALTALORBabel GEARX 0.84 -0.65", "setCalibration_JALTALORBabel GEARY -0.84 0.5"}
+                       Dim calibration = {"setCalibration_JALTALORBabel GEARX -0.65 0.84", "setCalibration_JALTALORBabel GEARY -0.84 0.5"}
                        Assert.Equal(calibration, Driver.Sent())
                        Driver.Pump(1100)
                        Assert.Equal(calibration, Driver.Sent())
