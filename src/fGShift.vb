@@ -183,18 +183,18 @@ Public Class fGShift
             If (lminy <> Single.Parse(ymin.Text)) Or (lmaxy <> Single.Parse(ymax.Text)) Then
                 fMain.setCalibration_JALTALORBabel("GEARY", Single.Parse(ymin.Text), Single.Parse(ymax.Text))
             End If
+            ' These are refreshed only on a passing tick, so limits seen while an axis failed are
+            ' still sent once both pass.
+            lminx = Single.Parse(xmin.Text)
+            lmaxx = Single.Parse(xmax.Text)
+            lminy = Single.Parse(ymin.Text)
+            lmaxy = Single.Parse(ymax.Text)
 
         Else
             marchal.ForeColor = Color.Red
             marcha.BackColor = Color.Red
 
         End If
-        ' These are refreshed on every tick, passing or not, so the next comparison is always
-        ' against the previous second.
-        lminx = Single.Parse(xmin.Text)
-        lmaxx = Single.Parse(xmax.Text)
-        lminy = Single.Parse(ymin.Text)
-        lmaxy = Single.Parse(ymax.Text)
 
     End Sub
 

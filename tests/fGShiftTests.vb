@@ -70,6 +70,21 @@ Public Class fGShiftTests
     End Sub
 
     <Fact>
+    Public Sub LimitsSeenBeforeTheCentringTestAreSentOnceBothAxesPass()
+        Driver.Run(Sub()
+                       Dim lever = OpenLever()
+                       Driver.Pump(50)
+                       Driver.SetInputs("GEARX 0.7", "GEARY 0.7")
+                       Driver.Pump(50)
+                       Driver.SetInputs("GEARX 0", "GEARY 0")
+                       Driver.Pump(1600)
+                       lever.Button1.PerformClick()
+                       Driver.Pump(1100)
+                       Assert.Equal({"setCalibration_JALTALORBabel GEARX -0.7 0.7", "setCalibration_JALTALORBabel GEARY -0.7 0.7"}, Driver.Sent())
+                   End Sub, "GEARX -0.7", "GEARY -0.7")
+    End Sub
+
+    <Fact>
     Public Sub FeedbackMotorSendsItsTrackBarOver255()
         Driver.Run(Sub()
                        Dim lever = OpenLever()
