@@ -34,7 +34,7 @@ Public Class fGShift
 
     End Sub
 
-    Private Sub Label8_Click(sender As System.Object, e As System.EventArgs) Handles marchal.Click
+    Private Sub marchal_Click(sender As System.Object, e As System.EventArgs) Handles marchal.Click
 
     End Sub
 

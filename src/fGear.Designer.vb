@@ -89,18 +89,18 @@ Partial Class fGear
         Me.Timer3 = New System.Windows.Forms.Timer(Me.components)
         Me.Timer4 = New System.Windows.Forms.Timer(Me.components)
         Me.Timer5 = New System.Windows.Forms.Timer(Me.components)
-        Me._pbclutch = New System.Windows.Forms.PictureBox()
-        Me._pbbrake = New System.Windows.Forms.PictureBox()
-        Me._pbgas = New System.Windows.Forms.PictureBox()
+        Me.pbclutch = New System.Windows.Forms.PictureBox()
+        Me.pbbrake = New System.Windows.Forms.PictureBox()
+        Me.pbgas = New System.Windows.Forms.PictureBox()
         Me.GroupBox2.SuspendLayout()
         CType(Me.clutchm, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.brakem, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         Me.Panel1.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
-        CType(Me._pbclutch, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me._pbbrake, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me._pbgas, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pbclutch, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pbbrake, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pbgas, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'GroupBox2
@@ -156,9 +156,9 @@ Partial Class fGear
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me._pbclutch)
-        Me.GroupBox1.Controls.Add(Me._pbbrake)
-        Me.GroupBox1.Controls.Add(Me._pbgas)
+        Me.GroupBox1.Controls.Add(Me.pbclutch)
+        Me.GroupBox1.Controls.Add(Me.pbbrake)
+        Me.GroupBox1.Controls.Add(Me.pbgas)
         Me.GroupBox1.Controls.Add(Me.Label26)
         Me.GroupBox1.Controls.Add(Me.Label24)
         Me.GroupBox1.Controls.Add(Me.Label27)
@@ -736,32 +736,32 @@ Partial Class fGear
         Me.Timer5.Enabled = True
         Me.Timer5.Interval = 1000
         '
-        '_pbclutch
+        'pbclutch
         '
-        Me._pbclutch.BackColor = System.Drawing.Color.LimeGreen
-        Me._pbclutch.Location = New System.Drawing.Point(274, 286)
-        Me._pbclutch.Name = "_pbclutch"
-        Me._pbclutch.Size = New System.Drawing.Size(0, 37)
-        Me._pbclutch.TabIndex = 58
-        Me._pbclutch.TabStop = False
+        Me.pbclutch.BackColor = System.Drawing.Color.LimeGreen
+        Me.pbclutch.Location = New System.Drawing.Point(274, 286)
+        Me.pbclutch.Name = "pbclutch"
+        Me.pbclutch.Size = New System.Drawing.Size(0, 37)
+        Me.pbclutch.TabIndex = 58
+        Me.pbclutch.TabStop = False
         '
-        '_pbbrake
+        'pbbrake
         '
-        Me._pbbrake.BackColor = System.Drawing.Color.LimeGreen
-        Me._pbbrake.Location = New System.Drawing.Point(274, 160)
-        Me._pbbrake.Name = "_pbbrake"
-        Me._pbbrake.Size = New System.Drawing.Size(0, 37)
-        Me._pbbrake.TabIndex = 57
-        Me._pbbrake.TabStop = False
+        Me.pbbrake.BackColor = System.Drawing.Color.LimeGreen
+        Me.pbbrake.Location = New System.Drawing.Point(274, 160)
+        Me.pbbrake.Name = "pbbrake"
+        Me.pbbrake.Size = New System.Drawing.Size(0, 37)
+        Me.pbbrake.TabIndex = 57
+        Me.pbbrake.TabStop = False
         '
-        '_pbgas
+        'pbgas
         '
-        Me._pbgas.BackColor = System.Drawing.Color.LimeGreen
-        Me._pbgas.Location = New System.Drawing.Point(274, 34)
-        Me._pbgas.Name = "_pbgas"
-        Me._pbgas.Size = New System.Drawing.Size(0, 37)
-        Me._pbgas.TabIndex = 56
-        Me._pbgas.TabStop = False
+        Me.pbgas.BackColor = System.Drawing.Color.LimeGreen
+        Me.pbgas.Location = New System.Drawing.Point(274, 34)
+        Me.pbgas.Name = "pbgas"
+        Me.pbgas.Size = New System.Drawing.Size(0, 37)
+        Me.pbgas.TabIndex = 56
+        Me.pbgas.TabStop = False
         '
         'fGear
         '
@@ -784,9 +784,9 @@ Partial Class fGear
         Me.Panel1.PerformLayout()
         Me.GroupBox3.ResumeLayout(False)
         Me.GroupBox3.PerformLayout()
-        CType(Me._pbclutch, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me._pbbrake, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me._pbgas, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pbclutch, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pbbrake, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pbgas, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
@@ -854,9 +854,9 @@ Partial Class fGear
     Friend WithEvents ede As System.Windows.Forms.CheckBox
     Friend WithEvents eab As System.Windows.Forms.CheckBox
     Friend WithEvents ear As System.Windows.Forms.CheckBox
-    Friend WithEvents _pbgas As System.Windows.Forms.PictureBox
-    Friend WithEvents _pbclutch As System.Windows.Forms.PictureBox
-    Friend WithEvents _pbbrake As System.Windows.Forms.PictureBox
+    Friend WithEvents pbgas As System.Windows.Forms.PictureBox
+    Friend WithEvents pbclutch As System.Windows.Forms.PictureBox
+    Friend WithEvents pbbrake As System.Windows.Forms.PictureBox
     Friend WithEvents war As System.Windows.Forms.CheckBox
     Friend WithEvents Timer5 As System.Windows.Forms.Timer
 End Class

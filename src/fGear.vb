@@ -112,9 +112,9 @@ Public Class fGear
         ' location.
         w = w * 438
         Try
-            _pbgas.Width = limit(w, 0, 438)
+            pbgas.Width = limit(w, 0, 438)
         Catch ex As Exception
-            _pbgas.Width = 0
+            pbgas.Width = 0
         End Try
 
 
@@ -125,18 +125,18 @@ Public Class fGear
         ' reading 1.5: 0.25 * 438 = 109.5, giving a width of 328.5.
         w = 438 - w
         Try
-            _pbclutch.Width = limit(w, 0, 438)
+            pbclutch.Width = limit(w, 0, 438)
         Catch ex As Exception
-            _pbclutch.Width = 0
+            pbclutch.Width = 0
         End Try
 
         w = maxBrake - minBrake
         w = (cvb - minBrake) / (maxBrake - minBrake)
         w = w * 438
         Try
-            _pbbrake.Width = limit(w, 0, 438)
+            pbbrake.Width = limit(w, 0, 438)
         Catch ex As Exception
-            _pbbrake.Width = 0
+            pbbrake.Width = 0
         End Try
 
         ' Digital inputs count as active above 0.5.
@@ -165,7 +165,7 @@ Public Class fGear
 
     End Sub
 
-    Private Sub fPed_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fGear_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         minClutch = fMain.getAIValueForCalibration_JALTALORBabel("CLUTCH")
         minBrake = fMain.getAIValueForCalibration_JALTALORBabel("BRAKE")
         minGas = fMain.getAIValueForCalibration_JALTALORBabel("GAS")
@@ -185,7 +185,7 @@ Public Class fGear
 
     End Sub
 
-    Private Sub pbgas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbgass.Click
+    Private Sub pbgass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbgass.Click
 
     End Sub
 

@@ -297,7 +297,7 @@ Public Class fWheel
 
     End Sub
 
-    Private Sub pbwheel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbwheell.Click
+    Private Sub pbwheell_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbwheell.Click
 
     End Sub
 

@@ -18,7 +18,7 @@ Public Class fGearTests
                        Assert.Equal({"0.125", "0", "1", "1"}, {pedals.clutchV.Text, pedals.clutchmin.Text, pedals.clutchmax.Text, pedals.clutchr.Text})
                        Assert.Equal({Color.Green, Color.Green, Color.Green}, {pedals.gasr.BackColor, pedals.braker.BackColor, pedals.clutchr.BackColor})
                        Assert.Equal({Color.Red, Color.Red, Color.Red}, {pedals.gase.BackColor, pedals.brakee.BackColor, pedals.clutche.BackColor})
-                       Assert.Equal({219, 219, 383}, {pedals._pbgas.Width, pedals._pbbrake.Width, pedals._pbclutch.Width})
+                       Assert.Equal({219, 219, 383}, {pedals.pbgas.Width, pedals.pbbrake.Width, pedals.pbclutch.Width})
                        Driver.Pump(600)
                        Assert.Equal({Color.Green, Color.Green, Color.Green}, {pedals.gase.BackColor, pedals.brakee.BackColor, pedals.clutche.BackColor})
                        Driver.Pump(1000)
