@@ -46,7 +46,7 @@ Public Class fGShift
         Dim pw As Single
 
         Dim av As Single = fMain.getAIValueForCalibration_JALTALORBabel("GEARX")
-        Dim i, j, va, vb As Single
+        Dim estx, esty, rangex As Single
 
         Dim bv As Single = fMain.getAIValueForCalibration_JALTALORBabel("GEARY")
         xv.Text = av
@@ -60,31 +60,30 @@ Public Class fGShift
         ymin.Text = miny
         ymax.Text = maxy
 
-        vb = maxx - minx
-        Dim a = maxy - miny
-        xr.Text = vb
-        yr.Text = a
+        rangex = maxx - minx
+        Dim rangey = maxy - miny
+        xr.Text = rangex
+        yr.Text = rangey
         ' Range only ever turns green; it never returns to red.
-        If vb > minxRange Then xr.BackColor = Color.Green
-        If a > minyRange Then yr.BackColor = Color.Green
-        i = Math.Abs(av - lxx)
-        j = Math.Abs(bv - lyy)
+        If rangex > minxRange Then xr.BackColor = Color.Green
+        If rangey > minyRange Then yr.BackColor = Color.Green
+        estx = Math.Abs(av - lxx)
+        esty = Math.Abs(bv - lyy)
         lxx = av
         lyy = bv
 
-        xe.Text = i
-        ye.Text = j
+        xe.Text = estx
+        ye.Text = esty
         ' Stability is the jump between two 10 ms readings; a red flag clears 500 ms after the
         ' last jump over 0.15.
-        If i > maxxEst Then
+        If estx > maxxEst Then
             xe.BackColor = Color.Red
             Timer3.Enabled = True
         End If
-        If j > maxyEst Then
+        If esty > maxyEst Then
             ye.BackColor = Color.Red
             Timer4.Enabled = True
         End If
-        vb = maxx - minx
         ' Maps the reading onto the 438-pixel bar; e.g. min -1, max 1 and reading 0 give 0.5, a
         ' width of 219.
         av = av - (minx)
@@ -98,7 +97,6 @@ Public Class fGShift
             ppbx.Width = 0
         End Try
 
-        vb = maxy - miny
         av = bv - (miny)
         av = av / (maxy - miny)
         pw = av * 438

@@ -104,7 +104,6 @@ Public Class fGear
         End If
 
         Dim w As Single
-        w = maxGas - minGas
         ' When max equals min, as on the first ticks, 0/0 gives NaN. Converting it to the integer
         ' Width throws, and the Catch sets the bar to 0.
         w = (cvg - minGas) / (maxGas - minGas)
@@ -118,7 +117,6 @@ Public Class fGear
         End Try
 
 
-        w = maxClutch - minClutch
         w = (cvc - minClutch) / (maxClutch - minClutch)
         w = w * 438
         ' The clutch bar is inverted, so it is full at the lowest reading. With min 1, max 3 and
@@ -130,7 +128,6 @@ Public Class fGear
             pbclutch.Width = 0
         End Try
 
-        w = maxBrake - minBrake
         w = (cvb - minBrake) / (maxBrake - minBrake)
         w = w * 438
         Try

@@ -32,7 +32,7 @@ Public Class fWheel
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Dim val, valR As Single
 
-        Dim valu, vAux, vStab As Single
+        Dim valu, vRange, vStab As Single
 
         valu = fMain.getValue_JALTALORBabel("WHEEL")
         valR = fMain.getAIValueForCalibration_JALTALORBabel("WHEEL")
@@ -47,9 +47,9 @@ Public Class fWheel
 
         wheelmin.Text = minWheel
         wheelmax.Text = maxWheel
-        vAux = maxWheel - minWheel
-        wheelr.Text = vAux
-        If (vAux > minWheelRange) Then
+        vRange = maxWheel - minWheel
+        wheelr.Text = vRange
+        If (vRange > minWheelRange) Then
             wheelr.BackColor = Color.Green
         End If
 
@@ -66,7 +66,6 @@ Public Class fWheel
         End If
 
         'dibujamos el progress bar dle volante
-        Dim s As Single = maxWheelG - minWheelG
         val = valR
         ' Example: a reading of 5 gives (5 - 1.5) / 7 = 0.5, then 244 px, then 488 - 244 = 244 px.
         val = (val - minWheelG) / (maxWheelG - minWheelG) 'para poner un valor entre 0 o 1
